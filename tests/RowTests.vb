@@ -1,7 +1,7 @@
 Public Class RowTests
     <Fact>
     Public Sub DetailRowReadsUnsetResultAndNivelesAsZero()
-        Dim row As New DetailComponetsView0402 With {.SkuArticulo = "A1"}
+        Dim row As New DetailComponetsView0402
         Assert.Equal(0D, row.RESULT)
         Assert.Equal(0, row.Nivel2)
         Assert.Equal(0, row.Nivel3)
@@ -9,7 +9,7 @@ Public Class RowTests
 
     <Fact>
     Public Sub ItemRowKeepsUnsetResultApartFromZero()
-        Dim row As New ItemComponentsView0420 With {.SkuArticulo = "A1"}
+        Dim row As New ItemComponentsView0420
         Assert.Null(row.RESULT)
         Assert.Null(row.Nivel2)
         Assert.Null(row.Nivel3)
